@@ -136,20 +136,20 @@ Public Class Form1
         ' The file is loaded before Checked is cleared, so the re-raised event loads it again. The
         ' bitmap from this outer call ends up shown. Bitmap.FromFile throws if the file is
         ' missing.
-        Dim photo = Bitmap.FromFile(curdir & "\img4.gif")
+        Dim photo = Bitmap.FromFile(IO.Path.Combine(curdir, "img4.gif"))
         Check7.Checked = False
         Label1.Image = photo
     End Sub
 
     Private Sub Check9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check9.CheckedChanged
-        Dim photo = Bitmap.FromFile(curdir & "\img5.gif")
+        Dim photo = Bitmap.FromFile(IO.Path.Combine(curdir, "img5.gif"))
         Check9.Checked = False
         Label1.Image = photo
     End Sub
 
     Private Sub Check8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check8.CheckedChanged
 
-        Dim photo = Bitmap.FromFile(curdir & "\img1.gif")
+        Dim photo = Bitmap.FromFile(IO.Path.Combine(curdir, "img1.gif"))
         Check8.Checked = False
         Label1.Image = photo
 
