@@ -24,6 +24,12 @@ Public Class Form1Tests
         Next
     End Sub
 
+    Private Sub ChooseGroup(button As Button, wahl As Integer, ParamArray shown As CheckBox())
+        button.PerformClick()
+        AssertOnlyVisible(shown)
+        Assert.Equal(wahl, CInt(Module1.wahl))
+    End Sub
+
     Private Sub Tick(box As CheckBox)
         box.Checked = True
         Assert.False(box.Checked)
@@ -49,9 +55,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub BackgroundBoxesColourTheLabel()
-        form.Button4.PerformClick()
-        AssertOnlyVisible(form.Check1, form.Check2, form.Check3)
-        Assert.Equal(2, CInt(Module1.wahl))
+        ChooseGroup(form.Button4, 2, form.Check1, form.Check2, form.Check3)
         Tick(form.Check1)
         Assert.Equal(Color.Blue, form.Label1.BackColor)
         Tick(form.Check2)
@@ -62,9 +66,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub FontBoxesColourTheText()
-        form.Button6.PerformClick()
-        AssertOnlyVisible(form.Check4, form.Check5, form.Check6)
-        Assert.Equal(3, CInt(Module1.wahl))
+        ChooseGroup(form.Button6, 3, form.Check4, form.Check5, form.Check6)
         Tick(form.Check4)
         Assert.Equal(Color.Blue, form.Label1.ForeColor)
         Tick(form.Check5)
@@ -75,9 +77,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PictureBoxesPutTheirImageOnTheLabel()
-        form.Button8.PerformClick()
-        AssertOnlyVisible(form.Check7, form.Check8, form.Check9)
-        Assert.Equal(4, CInt(Module1.wahl))
+        ChooseGroup(form.Button8, 4, form.Check7, form.Check8, form.Check9)
         ' The placeholder pictures differ in size: img4.gif 24x16, img1.gif 32x20, img5.gif 40x24.
         Tick(form.Check7)
         Assert.Equal(New Size(24, 16), form.Label1.Image.Size)
