@@ -133,24 +133,29 @@ Public Class Form1
     End Sub
 
     Private Sub Check7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check7.CheckedChanged
-        ' The file is loaded before Checked is cleared, so the re-raised event loads it again. The
-        ' bitmap from this outer call ends up shown. Bitmap.FromFile throws if the file is
-        ' missing.
+        ' Clearing Checked raises this event again; that pass loads nothing. The picture that is
+        ' replaced is disposed. Bitmap.FromFile throws if the file is missing.
+        If Not Check7.Checked Then Exit Sub
         Dim photo = Bitmap.FromFile(IO.Path.Combine(curdir, "img4.gif"))
         Check7.Checked = False
+        Label1.Image?.Dispose()
         Label1.Image = photo
     End Sub
 
     Private Sub Check9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check9.CheckedChanged
+        If Not Check9.Checked Then Exit Sub
         Dim photo = Bitmap.FromFile(IO.Path.Combine(curdir, "img5.gif"))
         Check9.Checked = False
+        Label1.Image?.Dispose()
         Label1.Image = photo
     End Sub
 
     Private Sub Check8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check8.CheckedChanged
 
+        If Not Check8.Checked Then Exit Sub
         Dim photo = Bitmap.FromFile(IO.Path.Combine(curdir, "img1.gif"))
         Check8.Checked = False
+        Label1.Image?.Dispose()
         Label1.Image = photo
 
     End Sub

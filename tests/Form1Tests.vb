@@ -80,9 +80,12 @@ Public Class Form1Tests
         ChooseGroup(form.Button8, 4, form.Check7, form.Check8, form.Check9)
         ' The placeholder pictures differ in size: img4.gif 24x16, img1.gif 32x20, img5.gif 40x24.
         Tick(form.Check7)
-        Assert.Equal(New Size(24, 16), form.Label1.Image.Size)
+        Dim first = form.Label1.Image
+        Assert.Equal(New Size(24, 16), first.Size)
         Tick(form.Check8)
         Assert.Equal(New Size(32, 20), form.Label1.Image.Size)
+        ' The picture that is replaced is disposed.
+        Assert.Throws(Of ArgumentException)(Function() first.Width)
         Tick(form.Check9)
         Assert.Equal(New Size(40, 24), form.Label1.Image.Size)
     End Sub
